@@ -7,6 +7,36 @@ Partial Public Class DBDataSet
         Private tablecheckoutcharges As checkoutchargesDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablecheckoutcharges = CType(Me.Table,checkoutchargesDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ID() As Integer
+            Get
+                Return CType(Me(Me.tablecheckoutcharges.IDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tablecheckoutcharges.IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property custid() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablecheckoutcharges.custidColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'custid' in table 'checkoutcharges' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablecheckoutcharges.custidColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property amount() As String
             Get
                 Try 

@@ -2,7 +2,7 @@ Partial Public Class DBDataSet
     Inherits Global.System.Data.DataSet
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Friend Sub InitVars(ByVal initTable As Boolean)
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
         Me.tablecharges = CType(MyBase.Tables("charges"),chargesDataTable)
         If (initTable = true) Then
             If (Not (Me.tablecharges) Is Nothing) Then
