@@ -29,7 +29,7 @@ Public Class Form4
         Dt.TableName = "Price"
         Da.Fill(Dt)
 
-        Dim Query1 As String = "select * from charges where cusid=Cust-0015"
+        Dim Query1 As String = "select * from charges where cusid='Cust-0015'"
         Dt1.Clear()
         Dt1.Columns.Clear()
         Com.CommandText = Query1
@@ -37,7 +37,7 @@ Public Class Form4
         Dt1.TableName = "Price"
         Da.Fill(Dt1)
 
-        Dim Query2 As String = "select * from CustomerReport where cusid=Cust-0015"
+        Dim Query2 As String = "select * from CustomerReport where cusid='Cust-0015'"
         Dt2.Clear()
         Dt2.Columns.Clear()
         Com.CommandText = Query2
