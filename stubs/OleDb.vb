@@ -47,7 +47,7 @@ Namespace Global.System.Data.OleDb
                 builder.ConnectionString = _connectionString
                 Dim dataDirectory As String = CStr(AppDomain.CurrentDomain.GetData("DataDirectory"))
                 If dataDirectory Is Nothing Then dataDirectory = AppDomain.CurrentDomain.BaseDirectory
-                Return CStr(builder("Data Source")).Replace("|DataDirectory|", dataDirectory.TrimEnd("/"c, "\"c) & "\").Replace("\"c, Path.DirectorySeparatorChar)
+                Return CStr(builder("Data Source")).Replace("|DataDirectory|", dataDirectory.TrimEnd("/"c, "\"c)).Replace("\"c, Path.DirectorySeparatorChar)
             End Get
         End Property
 
