@@ -18,6 +18,7 @@ Public Class Form4
     Private printerDpiX As Single
     Private printerDpiY As Single
     Private Declare Function GetDC Lib "user32.dll" Alias "GetDC" (ByVal hwnd As IntPtr) As IntPtr
+    Private Declare Function ReleaseDC Lib "user32.dll" Alias "ReleaseDC" (ByVal hwnd As IntPtr, ByVal hdc As IntPtr) As Integer
     Private Sub Form4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim Query As String = "select * from hotelname"
         ' Clearing rows and columns lets Fill rebuild the schema from this query, so a reload
@@ -42,7 +43,7 @@ Public Class Form4
         Dt2.Columns.Clear()
         Com.CommandText = Query2
         Da.SelectCommand = Com
-        Dt1.TableName = "Price"
+        Dt2.TableName = "Price"
         Da.Fill(Dt2)
 
         Dim msg As String = MsgBox("Do you want to Print This Customer Insformation?", MsgBoxStyle.OkCancel + MsgBoxStyle.Information, "Hotel Management System")
@@ -82,9 +83,12 @@ Public Class Form4
         Dim g As Graphics
         ' A null window handle gives the device context of the whole screen, so these are screen
         ' DPI values.
-        g = Graphics.FromHdc(GetDC(IntPtr.Zero))
+        Dim hdc As IntPtr = GetDC(IntPtr.Zero)
+        g = Graphics.FromHdc(hdc)
         Me.screenDpiX = g.DpiX
         Me.screenDpiY = g.DpiY
+        g.Dispose()
+        ReleaseDC(IntPtr.Zero, hdc)
 
         Me.PrintDoc.PrinterSettings = Me.printerSettings1
         paperSize = PrintDoc.DefaultPageSettings.PaperSize

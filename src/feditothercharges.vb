@@ -16,12 +16,14 @@ Public Class feditothercharges
     Dim Li As ListViewItem
     ''' <summary>
     ''' Holds the ID of the row last clicked, double-clicked or picked from the context menu. Change
-    ''' and Delete act on this value, so it must be set before either runs.
+    ''' and Delete act on this value. Search and each delete clear it; while it is empty, Change,
+    ''' Delete and the context menu's Edit with no row selected report that no item is found.
     ''' </summary>
     Dim id As String
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         LstUser.Items.Clear()
+        id = Nothing
         cusid = ComboBox1.Text
 
 
@@ -144,7 +146,7 @@ Public Class feditothercharges
     Private Sub btnChange_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnChange.Click
 
 
-        If LstUser.Items.Count > 0 Then
+        If LstUser.Items.Count > 0 And id <> "" Then
 
             If txttype.Text <> "" Then
 
@@ -216,7 +218,7 @@ Public Class feditothercharges
     End Sub
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
-        If LstUser.Items.Count > 0 Then
+        If LstUser.Items.Count > 0 And id <> "" Then
             Dim result As String
             result = MsgBox("Do you to delete this Record.", MsgBoxStyle.OkCancel + MsgBoxStyle.Information + MsgBoxStyle.DefaultButton1, "Hotel Management System")
             ' MsgBox returns 1 for OK. Cancel returns 2 and leaves the row in place.
@@ -230,6 +232,7 @@ Public Class feditothercharges
                 Da.SelectCommand = Com
                 Com.ExecuteNonQuery()
                 Com.Parameters.Clear()
+                id = Nothing
                 MessageBox.Show("complete")
 
                 LstUser.Items.Clear()
@@ -275,7 +278,7 @@ Public Class feditothercharges
     End Sub
 
     Private Sub EditToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditToolStripMenuItem.Click
-        If LstUser.Items.Count > 0 Then
+        If LstUser.Items.Count > 0 And (LstUser.SelectedItems.Count > 0 Or id <> "") Then
 
             For Each Li In LstUser.SelectedItems
                 id = Li.Text
@@ -358,6 +361,7 @@ Public Class feditothercharges
                 Da.SelectCommand = Com
                 Com.ExecuteNonQuery()
                 Com.Parameters.Clear()
+                id = Nothing
 
                 LstUser.Items.Clear()
                 Dt.Clear()

@@ -1,9 +1,10 @@
 /*
- * Stand-in for user32.dll's GetDC, which Windows alone has. Form4 asks it for the screen's device
- * context and hands that to Graphics.FromHdc, which under Mono's libgdiplus takes a GDI+ graphics
+ * Stand-in for user32.dll's GetDC and ReleaseDC, which Windows alone has. Form4 asks GetDC for the
+ * screen's device context and hands that to Graphics.FromHdc, which under Mono's libgdiplus takes a GDI+ graphics
  * in its place: here the graphics of a 1x1 bitmap, which reports the display's DPI. The window
  * handle is not used, as Form4 asks only for the whole screen. GDI+ is already started by then,
- * by the form that calls it. Built into the program's folder as libuser32.dll.so, where Mono
+ * by the form that calls it. The one context lives as long as the program, so ReleaseDC has nothing
+ * to free and reports it released. Built into the program's folder as libuser32.dll.so, where Mono
  * looks for user32.dll.
  */
 #include <stddef.h>
@@ -23,4 +24,11 @@ void *GetDC(void *hwnd)
         && GdipCreateBitmapFromScan0(1, 1, 0, PixelFormat32bppARGB, NULL, &bitmap) == 0)
         GdipGetImageGraphicsContext(bitmap, &graphics);
     return graphics;
+}
+
+int ReleaseDC(void *hwnd, void *hdc)
+{
+    (void) hwnd;
+    (void) hdc;
+    return 1;
 }

@@ -82,7 +82,7 @@ Public Class EditOtherChargesTests
     End Sub
 
     <Fact>
-    Public Sub ChangeWritesNothingWithoutAListATypeOrAnAmount()
+    Public Sub ChangeWritesNothingWithoutAChosenChargeATypeOrAnAmount()
         Dim before As String() = Charges()
         Dim form As feditothercharges = Searched("Cust-0015")
         form.ComboBox1.SelectedValue = "Cust-0017"
@@ -97,6 +97,10 @@ Public Class EditOtherChargesTests
         form.txttype.Text = "Dry clean"
         form.txtamount.Text = ""
         Assert.Equal(New String() {"Please Enter amount"}, Answering(AddressOf form.btnChange.PerformClick))
+        form.txtamount.Text = "25"
+        form.ComboBox1.SelectedValue = "Cust-0016"
+        form.Button2.PerformClick()
+        Assert.Equal(New String() {"Not Iteam Found for Update"}, Answering(AddressOf form.btnChange.PerformClick))
         Assert.Equal(before, Charges())
         form.Close()
     End Sub
@@ -104,6 +108,11 @@ Public Class EditOtherChargesTests
     <Fact>
     Public Sub DeleteAsksAndDeletesTheChargeOnOkOnly()
         Dim form As feditothercharges = Searched("Cust-0015")
+        Pick(form, "Laundry")
+        form.ComboBox1.SelectedValue = "Cust-0016"
+        form.Button2.PerformClick()
+        Assert.Equal(New String() {"Not Iteam Found for Delete"}, Answering(AddressOf form.btnDelete.PerformClick))
+        Assert.Equal(5, Charges().Length)
         form.ComboBox1.SelectedValue = "Cust-0017"
         form.Button2.PerformClick()
         Assert.Equal(New String() {"Not Iteam Found for Delete"}, Answering(AddressOf form.btnDelete.PerformClick))
@@ -127,6 +136,7 @@ Public Class EditOtherChargesTests
         Assert.Equal(New String() {Question}, Answering(AddressOf form.DeleteToolStripMenuItem.PerformClick, "OK"))
         Assert.Equal(New String() {"1 Laundry 20"}, Listed(form))
         Assert.DoesNotContain("2 Minibar 35", Charges())
+        Assert.Equal(New String() {"Not Iteam Found for Update"}, Answering(AddressOf form.EditToolStripMenuItem.PerformClick))
         form.LstUser.Items.Clear()
         Assert.Equal(New String() {"Not Iteam Found for Delete"}, Answering(AddressOf form.DeleteToolStripMenuItem.PerformClick))
         form.Close()
@@ -135,11 +145,14 @@ Public Class EditOtherChargesTests
     <Fact>
     Public Sub TheContextMenusEditFillsInTheGuestAndTheChargeAndEnablesTheBoxes()
         Dim form As feditothercharges = Searched("Cust-0015")
+        Assert.Equal(New String() {"Not Iteam Found for Update"}, Answering(AddressOf form.EditToolStripMenuItem.PerformClick))
         form.txtcustname.Text = ""
         form.LstUser.Items(1).Selected = True
         form.EditToolStripMenuItem.PerformClick()
         Assert.Equal(New String() {"Ann Lee", "P123", "Minibar", "35"}, {form.txtcustname.Text, form.txtpassnumber.Text, form.txttype.Text, form.txtamount.Text})
         Assert.True(form.txttype.Enabled AndAlso form.txtamount.Enabled AndAlso Not form.txtcustname.Enabled)
+        Answering(AddressOf form.btnDelete.PerformClick, "OK")
+        Assert.Equal(New String() {"Not Iteam Found for Update"}, Answering(AddressOf form.EditToolStripMenuItem.PerformClick))
         form.Close()
     End Sub
 
