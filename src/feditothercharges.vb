@@ -15,9 +15,9 @@ Public Class feditothercharges
 
     Dim Li As ListViewItem
     ''' <summary>
-    ''' Holds the ID of the row last clicked, double-clicked or picked from the context menu. Change
-    ''' and Delete act on this value. Search and each delete clear it; while it is empty, Change,
-    ''' Delete and the context menu's Edit with no row selected report that no item is found.
+    ''' Holds the ID of the row last selected, clicked, double-clicked or picked from the context
+    ''' menu. Change and Delete act on this value. Search and each delete clear it; while it is empty,
+    ''' Change, Delete and the context menu's Edit with no row selected report that no item is found.
     ''' </summary>
     Dim id As String
 
@@ -403,7 +403,7 @@ Public Class feditothercharges
 
     End Sub
 
-    Private Sub LstUser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LstUser.Click
+    Private Sub LstUser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LstUser.Click, LstUser.SelectedIndexChanged
 
         For Each Li In LstUser.SelectedItems
             id = Li.Text

@@ -118,7 +118,8 @@ Public Class EditOtherChargesTests
         Assert.Equal(New String() {"Not Iteam Found for Delete"}, Answering(AddressOf form.btnDelete.PerformClick))
         form.ComboBox1.SelectedValue = "Cust-0015"
         form.Button2.PerformClick()
-        Pick(form, "Minibar")
+        Pick(form, "Laundry")
+        form.LstUser.Items(1).Selected = True
         Assert.Equal(New String() {Question}, Answering(AddressOf form.btnDelete.PerformClick, "Cancel"))
         Assert.Equal(5, Charges().Length)
         Assert.Equal(New String() {Question, "complete"}, Answering(AddressOf form.btnDelete.PerformClick, "OK"))
