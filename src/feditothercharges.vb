@@ -17,7 +17,7 @@ Public Class feditothercharges
     ''' <summary>
     ''' Holds the ID of the row last selected, clicked, double-clicked or picked from the context
     ''' menu. Change and Delete act on this value. Search and each delete clear it; while it is empty,
-    ''' Change, Delete and the context menu's Edit with no row selected report that no item is found.
+    ''' Change, Delete and the context menu's Edit report that no item is found.
     ''' </summary>
     Dim id As String
 
@@ -278,7 +278,7 @@ Public Class feditothercharges
     End Sub
 
     Private Sub EditToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditToolStripMenuItem.Click
-        If LstUser.Items.Count > 0 And (LstUser.SelectedItems.Count > 0 Or id <> "") Then
+        If LstUser.Items.Count > 0 And id <> "" Then
 
             For Each Li In LstUser.SelectedItems
                 id = Li.Text
