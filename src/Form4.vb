@@ -46,7 +46,7 @@ Public Class Form4
         Dt2.TableName = "Price"
         Da.Fill(Dt2)
 
-        Dim msg As String = MsgBox("Do you want to Print This Customer Insformation?", MsgBoxStyle.OkCancel + MsgBoxStyle.Information, "Hotel Management System")
+        Dim msg As MsgBoxResult = MsgBox("Do you want to Print This Customer Insformation?", MsgBoxStyle.OkCancel + MsgBoxStyle.Information, "Hotel Management System")
         If msg = vbOK Then
             If firstPreview Then
                 Call printInit()

@@ -219,10 +219,10 @@ Public Class feditothercharges
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         If LstUser.Items.Count > 0 And id <> "" Then
-            Dim result As String
+            Dim result As MsgBoxResult
             result = MsgBox("Do you to delete this Record.", MsgBoxStyle.OkCancel + MsgBoxStyle.Information + MsgBoxStyle.DefaultButton1, "Hotel Management System")
-            ' MsgBox returns 1 for OK. Cancel returns 2 and leaves the row in place.
-            If result = 1 Then
+            ' Cancel leaves the row in place.
+            If result = MsgBoxResult.Ok Then
                 Dim str As String
                 str = "Delete from charges where ID=?"
 
@@ -349,9 +349,9 @@ Public Class feditothercharges
             Next
             'DELETE BUTTON CLICK
 
-            Dim result As String
+            Dim result As MsgBoxResult
             result = MsgBox("Do you to delete this Record.", MsgBoxStyle.OkCancel + MsgBoxStyle.Information + MsgBoxStyle.DefaultButton1, "Hotel Management System")
-            If result = 1 Then
+            If result = MsgBoxResult.Ok Then
                 Dim str As String
                 str = "Delete from charges where ID=?"
 
