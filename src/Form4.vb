@@ -99,57 +99,53 @@ Public Class Form4
 
         ' Resolution is dots per inch, so dividing by 25.4 gives dots per millimetre, for example
         ' 600 / 25.4 is about 23.62.
-        Me.printerDpiX = Single.Parse(PrintDoc.DefaultPageSettings.PrinterResolution.X / 25.4)
-        Me.printerDpiY = Single.Parse(PrintDoc.DefaultPageSettings.PrinterResolution.Y / 25.4)
+        Me.printerDpiX = CSng(PrintDoc.DefaultPageSettings.PrinterResolution.X / 25.4)
+        Me.printerDpiY = CSng(PrintDoc.DefaultPageSettings.PrinterResolution.Y / 25.4)
     End Sub
     Private Sub PrintDoc_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDoc.PrintPage
-        Dim pageWidth As Integer
-        Dim pageHeight As Integer
-        pageHeight = Me.pageHeight
-        pageWidth = Me.pageWidth
         ' Needs at least one hotelname row with four columns: name, then three header lines; an
         ' empty table throws here.
-        e.Graphics.DrawString(Dt.Rows(0).Item(0).ToString, New Font("Microsoft Sans Serif", Single.Parse("11.25"), FontStyle.Bold), New SolidBrush(Color.Black), 50, 25)
-        e.Graphics.DrawString(Dt.Rows(0).Item(1).ToString, New Font("Microsoft Sans Serif", Single.Parse("9.25")), New SolidBrush(Color.Black), 50, 45)
-        e.Graphics.DrawString(Dt.Rows(0).Item(2).ToString, New Font("Microsoft Sans Serif", Single.Parse("9.25")), New SolidBrush(Color.Black), 50, 65)
-        e.Graphics.DrawString(Dt.Rows(0).Item(3).ToString, New Font("Microsoft Sans Serif", Single.Parse("9.25")), New SolidBrush(Color.Black), 50, 85)
+        e.Graphics.DrawString(Dt.Rows(0).Item(0).ToString, New Font("Microsoft Sans Serif", 11.25!, FontStyle.Bold), New SolidBrush(Color.Black), 50, 25)
+        e.Graphics.DrawString(Dt.Rows(0).Item(1).ToString, New Font("Microsoft Sans Serif", 9.25!), New SolidBrush(Color.Black), 50, 45)
+        e.Graphics.DrawString(Dt.Rows(0).Item(2).ToString, New Font("Microsoft Sans Serif", 9.25!), New SolidBrush(Color.Black), 50, 65)
+        e.Graphics.DrawString(Dt.Rows(0).Item(3).ToString, New Font("Microsoft Sans Serif", 9.25!), New SolidBrush(Color.Black), 50, 85)
         e.Graphics.DrawLine(Pens.Black, 50, 100, 450, 100)
-        e.Graphics.DrawString("Customer ID", New Font("Microsoft Sans Serif", Single.Parse("9.25"), FontStyle.Bold), New SolidBrush(Color.Black), 470, 25)
+        e.Graphics.DrawString("Customer ID", New Font("Microsoft Sans Serif", 9.25!, FontStyle.Bold), New SolidBrush(Color.Black), 470, 25)
         ' Columns of CustomerReport are read by position (0, 9, 10, 6, 7, 1, 3), so a change in
         ' its column order shifts the bill.
-        e.Graphics.DrawString(Dt2.Rows(0).Item(0).ToString, New Font("Microsoft Sans Serif", Single.Parse("9.25")), New SolidBrush(Color.Black), 600, 25)
-        e.Graphics.DrawString("Room Type", New Font("Microsoft Sans Serif", Single.Parse("9.25"), FontStyle.Bold), New SolidBrush(Color.Black), 470, 50)
-        e.Graphics.DrawString(Dt2.Rows(0).Item(9).ToString, New Font("Microsoft Sans Serif", Single.Parse("9.25")), New SolidBrush(Color.Black), 600, 50)
-        e.Graphics.DrawString("Room Number", New Font("Microsoft Sans Serif", Single.Parse("9.25"), FontStyle.Bold), New SolidBrush(Color.Black), 470, 75)
-        e.Graphics.DrawString(Dt2.Rows(0).Item(10).ToString, New Font("Microsoft Sans Serif", Single.Parse("9.25")), New SolidBrush(Color.Black), 600, 75)
-        e.Graphics.DrawString("Check In Date", New Font("Microsoft Sans Serif", Single.Parse("9.25"), FontStyle.Bold), New SolidBrush(Color.Black), 470, 100)
+        e.Graphics.DrawString(Dt2.Rows(0).Item(0).ToString, New Font("Microsoft Sans Serif", 9.25!), New SolidBrush(Color.Black), 600, 25)
+        e.Graphics.DrawString("Room Type", New Font("Microsoft Sans Serif", 9.25!, FontStyle.Bold), New SolidBrush(Color.Black), 470, 50)
+        e.Graphics.DrawString(Dt2.Rows(0).Item(9).ToString, New Font("Microsoft Sans Serif", 9.25!), New SolidBrush(Color.Black), 600, 50)
+        e.Graphics.DrawString("Room Number", New Font("Microsoft Sans Serif", 9.25!, FontStyle.Bold), New SolidBrush(Color.Black), 470, 75)
+        e.Graphics.DrawString(Dt2.Rows(0).Item(10).ToString, New Font("Microsoft Sans Serif", 9.25!), New SolidBrush(Color.Black), 600, 75)
+        e.Graphics.DrawString("Check In Date", New Font("Microsoft Sans Serif", 9.25!, FontStyle.Bold), New SolidBrush(Color.Black), 470, 100)
         ' Date.Parse follows the current culture and throws on an empty value; only the date part
         ' is printed.
-        e.Graphics.DrawString(Date.Parse(Dt2.Rows(0).Item(6).ToString).Date, New Font("Microsoft Sans Serif", Single.Parse("9.25")), New SolidBrush(Color.Black), 600, 100)
-        e.Graphics.DrawString("Check Out Date", New Font("Microsoft Sans Serif", Single.Parse("9.25"), FontStyle.Bold), New SolidBrush(Color.Black), 470, 125)
-        e.Graphics.DrawString(Date.Parse(Dt2.Rows(0).Item(7).ToString).Date, New Font("Microsoft Sans Serif", Single.Parse("9.25")), New SolidBrush(Color.Black), 600, 125)
+        e.Graphics.DrawString(Date.Parse(Dt2.Rows(0).Item(6).ToString).Date, New Font("Microsoft Sans Serif", 9.25!), New SolidBrush(Color.Black), 600, 100)
+        e.Graphics.DrawString("Check Out Date", New Font("Microsoft Sans Serif", 9.25!, FontStyle.Bold), New SolidBrush(Color.Black), 470, 125)
+        e.Graphics.DrawString(Date.Parse(Dt2.Rows(0).Item(7).ToString).Date, New Font("Microsoft Sans Serif", 9.25!), New SolidBrush(Color.Black), 600, 125)
         ' This left block starts at y 105, just under the rule at 100, while the right block runs
         ' from 25 to 125 beside it.
-        e.Graphics.DrawString("Guest Name", New Font("Microsoft Sans Serif", Single.Parse("9.25"), FontStyle.Bold), New SolidBrush(Color.Black), 50, 105)
-        e.Graphics.DrawString(Dt2.Rows(0).Item(1).ToString, New Font("Microsoft Sans Serif", Single.Parse("9.25")), New SolidBrush(Color.Black), 150, 105)
+        e.Graphics.DrawString("Guest Name", New Font("Microsoft Sans Serif", 9.25!, FontStyle.Bold), New SolidBrush(Color.Black), 50, 105)
+        e.Graphics.DrawString(Dt2.Rows(0).Item(1).ToString, New Font("Microsoft Sans Serif", 9.25!), New SolidBrush(Color.Black), 150, 105)
         e.Graphics.DrawLine(Pens.Black, 150, 123, 450, 123)
-        e.Graphics.DrawString("Address", New Font("Microsoft Sans Serif", Single.Parse("9.25"), FontStyle.Bold), New SolidBrush(Color.Black), 50, 130)
-        e.Graphics.DrawString(Dt2.Rows(0).Item(3).ToString, New Font("Microsoft Sans Serif", Single.Parse("9.25")), New SolidBrush(Color.Black), 150, 130)
+        e.Graphics.DrawString("Address", New Font("Microsoft Sans Serif", 9.25!, FontStyle.Bold), New SolidBrush(Color.Black), 50, 130)
+        e.Graphics.DrawString(Dt2.Rows(0).Item(3).ToString, New Font("Microsoft Sans Serif", 9.25!), New SolidBrush(Color.Black), 150, 130)
         e.Graphics.DrawLine(Pens.Black, 150, 148, 450, 148)
         ' Header row spans x 50 to 700, 28 high, split at 250 and 450 into three columns.
         e.Graphics.DrawRectangle(Pens.Black, 50, 155, 650, 28)
         e.Graphics.DrawLine(Pens.Black, 250, 155, 250, 183)
         e.Graphics.DrawLine(Pens.Black, 450, 155, 450, 183)
-        e.Graphics.DrawString("Charges", New Font("Microsoft Sans Serif", Single.Parse("9.25"), FontStyle.Bold), New SolidBrush(Color.Black), 125, 165)
-        e.Graphics.DrawString("Charges Summary", New Font("Microsoft Sans Serif", Single.Parse("9.25"), FontStyle.Bold), New SolidBrush(Color.Black), 300, 165)
-        e.Graphics.DrawString("Amount Total", New Font("Microsoft Sans Serif", Single.Parse("9.25"), FontStyle.Bold), New SolidBrush(Color.Black), 525, 165)
+        e.Graphics.DrawString("Charges", New Font("Microsoft Sans Serif", 9.25!, FontStyle.Bold), New SolidBrush(Color.Black), 125, 165)
+        e.Graphics.DrawString("Charges Summary", New Font("Microsoft Sans Serif", 9.25!, FontStyle.Bold), New SolidBrush(Color.Black), 300, 165)
+        e.Graphics.DrawString("Amount Total", New Font("Microsoft Sans Serif", 9.25!, FontStyle.Bold), New SolidBrush(Color.Black), 525, 165)
         ' The first data row sits directly below the header, from y 183 to 211, with the same
         ' column splits.
         e.Graphics.DrawRectangle(Pens.Black, 50, 183, 650, 28)
         e.Graphics.DrawLine(Pens.Black, 250, 183, 250, 211)
         e.Graphics.DrawLine(Pens.Black, 450, 183, 450, 211)
-        e.Graphics.DrawString("Lodging", New Font("Microsoft Sans Serif", Single.Parse("9.25")), New SolidBrush(Color.Black), 120, 193)
-        e.Graphics.DrawString("Lodging", New Font("Microsoft Sans Serif", Single.Parse("9.25")), New SolidBrush(Color.Black), 120, 193)
-        e.Graphics.DrawString("Lodging", New Font("Microsoft Sans Serif", Single.Parse("9.25")), New SolidBrush(Color.Black), 120, 193)
+        e.Graphics.DrawString("Lodging", New Font("Microsoft Sans Serif", 9.25!), New SolidBrush(Color.Black), 120, 193)
+        e.Graphics.DrawString("Lodging", New Font("Microsoft Sans Serif", 9.25!), New SolidBrush(Color.Black), 120, 193)
+        e.Graphics.DrawString("Lodging", New Font("Microsoft Sans Serif", 9.25!), New SolidBrush(Color.Black), 120, 193)
     End Sub
 End Class
