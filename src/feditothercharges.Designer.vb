@@ -27,7 +27,7 @@ Partial Class feditothercharges
         Me.Label4 = New System.Windows.Forms.Label
         Me.Label5 = New System.Windows.Forms.Label
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
-        Me.LstUser = New System.Windows.Forms.ListView
+        Me.LstCharges = New System.Windows.Forms.ListView
         Me.ColumnHeader3 = New System.Windows.Forms.ColumnHeader
         Me.ColumnHeader1 = New System.Windows.Forms.ColumnHeader("(none)")
         Me.ColumnHeader2 = New System.Windows.Forms.ColumnHeader
@@ -38,11 +38,11 @@ Partial Class feditothercharges
         Me.txtcustname = New System.Windows.Forms.TextBox
         Me.txttype = New System.Windows.Forms.TextBox
         Me.txtpassnumber = New System.Windows.Forms.TextBox
-        Me.Button1 = New System.Windows.Forms.Button
+        Me.btnClose = New System.Windows.Forms.Button
         Me.btnDelete = New System.Windows.Forms.Button
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.ComboBox1 = New System.Windows.Forms.ComboBox
-        Me.Button2 = New System.Windows.Forms.Button
+        Me.btnSearch = New System.Windows.Forms.Button
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
         Me.GroupBox3 = New System.Windows.Forms.GroupBox
         Me.ContextMenuStrip1.SuspendLayout()
@@ -121,23 +121,23 @@ Partial Class feditothercharges
         'ToolTip1
         '
         '
-        'LstUser
+        'LstCharges
         '
-        Me.LstUser.Alignment = System.Windows.Forms.ListViewAlignment.Left
-        Me.LstUser.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader3, Me.ColumnHeader1, Me.ColumnHeader2})
-        Me.LstUser.ContextMenuStrip = Me.ContextMenuStrip1
-        Me.LstUser.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LstUser.FullRowSelect = True
-        Me.LstUser.GridLines = True
-        Me.LstUser.Location = New System.Drawing.Point(23, 78)
-        Me.LstUser.MultiSelect = False
-        Me.LstUser.Name = "LstUser"
-        Me.LstUser.Scrollable = False
-        Me.LstUser.Size = New System.Drawing.Size(158, 218)
-        Me.LstUser.TabIndex = 54
-        Me.ToolTip1.SetToolTip(Me.LstUser, "Double-Click to Change User Type and Amount")
-        Me.LstUser.UseCompatibleStateImageBehavior = False
-        Me.LstUser.View = System.Windows.Forms.View.Details
+        Me.LstCharges.Alignment = System.Windows.Forms.ListViewAlignment.Left
+        Me.LstCharges.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader3, Me.ColumnHeader1, Me.ColumnHeader2})
+        Me.LstCharges.ContextMenuStrip = Me.ContextMenuStrip1
+        Me.LstCharges.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LstCharges.FullRowSelect = True
+        Me.LstCharges.GridLines = True
+        Me.LstCharges.Location = New System.Drawing.Point(23, 78)
+        Me.LstCharges.MultiSelect = False
+        Me.LstCharges.Name = "LstCharges"
+        Me.LstCharges.Scrollable = False
+        Me.LstCharges.Size = New System.Drawing.Size(158, 218)
+        Me.LstCharges.TabIndex = 54
+        Me.ToolTip1.SetToolTip(Me.LstCharges, "Double-Click to Change User Type and Amount")
+        Me.LstCharges.UseCompatibleStateImageBehavior = False
+        Me.LstCharges.View = System.Windows.Forms.View.Details
         '
         'ColumnHeader3
         '
@@ -210,16 +210,16 @@ Partial Class feditothercharges
         Me.txtpassnumber.Size = New System.Drawing.Size(237, 22)
         Me.txtpassnumber.TabIndex = 38
         '
-        'Button1
+        'btnClose
         '
-        Me.Button1.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Button1.ImageKey = "Delete.ico"
-        Me.Button1.Location = New System.Drawing.Point(315, 19)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(75, 23)
-        Me.Button1.TabIndex = 48
-        Me.Button1.Text = "Close"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.btnClose.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnClose.ImageKey = "Delete.ico"
+        Me.btnClose.Location = New System.Drawing.Point(315, 19)
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Size = New System.Drawing.Size(75, 23)
+        Me.btnClose.TabIndex = 48
+        Me.btnClose.Text = "Close"
+        Me.btnClose.UseVisualStyleBackColor = True
         '
         'btnDelete
         '
@@ -259,22 +259,22 @@ Partial Class feditothercharges
         Me.ComboBox1.Size = New System.Drawing.Size(146, 21)
         Me.ComboBox1.TabIndex = 55
         '
-        'Button2
+        'btnSearch
         '
-        Me.Button2.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Button2.ImageKey = "Delete.ico"
-        Me.Button2.Location = New System.Drawing.Point(411, 22)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(75, 23)
-        Me.Button2.TabIndex = 56
-        Me.Button2.Text = "Search"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.btnSearch.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnSearch.ImageKey = "Delete.ico"
+        Me.btnSearch.Location = New System.Drawing.Point(411, 22)
+        Me.btnSearch.Name = "btnSearch"
+        Me.btnSearch.Size = New System.Drawing.Size(75, 23)
+        Me.btnSearch.TabIndex = 56
+        Me.btnSearch.Text = "Search"
+        Me.btnSearch.UseVisualStyleBackColor = True
         '
         'GroupBox2
         '
         Me.GroupBox2.BackColor = System.Drawing.Color.Transparent
         Me.GroupBox2.Controls.Add(Me.btnChange)
-        Me.GroupBox2.Controls.Add(Me.Button1)
+        Me.GroupBox2.Controls.Add(Me.btnClose)
         Me.GroupBox2.Controls.Add(Me.btnDelete)
         Me.GroupBox2.Location = New System.Drawing.Point(187, 232)
         Me.GroupBox2.Name = "GroupBox2"
@@ -287,7 +287,7 @@ Partial Class feditothercharges
         Me.GroupBox3.BackColor = System.Drawing.Color.Transparent
         Me.GroupBox3.Controls.Add(Me.Label3)
         Me.GroupBox3.Controls.Add(Me.ComboBox1)
-        Me.GroupBox3.Controls.Add(Me.Button2)
+        Me.GroupBox3.Controls.Add(Me.btnSearch)
         Me.GroupBox3.Location = New System.Drawing.Point(23, 12)
         Me.GroupBox3.Name = "GroupBox3"
         Me.GroupBox3.Size = New System.Drawing.Size(573, 54)
@@ -303,7 +303,7 @@ Partial Class feditothercharges
         Me.ClientSize = New System.Drawing.Size(615, 321)
         Me.Controls.Add(Me.GroupBox2)
         Me.Controls.Add(Me.GroupBox1)
-        Me.Controls.Add(Me.LstUser)
+        Me.Controls.Add(Me.LstCharges)
         Me.Controls.Add(Me.GroupBox3)
         Me.DoubleBuffered = True
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
@@ -328,7 +328,7 @@ Partial Class feditothercharges
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
-    Friend WithEvents LstUser As System.Windows.Forms.ListView
+    Friend WithEvents LstCharges As System.Windows.Forms.ListView
     Friend WithEvents ColumnHeader3 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
@@ -339,11 +339,11 @@ Partial Class feditothercharges
     Friend WithEvents txtcustname As System.Windows.Forms.TextBox
     Friend WithEvents txttype As System.Windows.Forms.TextBox
     Friend WithEvents txtpassnumber As System.Windows.Forms.TextBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents btnClose As System.Windows.Forms.Button
     Friend WithEvents btnDelete As System.Windows.Forms.Button
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents btnSearch As System.Windows.Forms.Button
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
 End Class

@@ -21,8 +21,8 @@ Public Class feditothercharges
     ''' </summary>
     Dim id As String
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        LstUser.Items.Clear()
+    Private Sub btnSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearch.Click
+        LstCharges.Items.Clear()
         id = Nothing
         cusid = ComboBox1.Text
 
@@ -62,7 +62,7 @@ Public Class feditothercharges
             txtamount.Enabled = False
             txttype.Enabled = False
             For i = 0 To Dt1.Rows.Count - 1
-                AddDataToLvw(Me.LstUser, Dt1.Rows.Item(i).Item(0).ToString, Dt1.Rows.Item(i).Item(1).ToString, Dt1.Rows.Item(i).Item(2).ToString)
+                AddDataToLvw(Me.LstCharges, Dt1.Rows.Item(i).Item(0).ToString, Dt1.Rows.Item(i).Item(1).ToString, Dt1.Rows.Item(i).Item(2).ToString)
             Next
         End If
 
@@ -103,7 +103,7 @@ Public Class feditothercharges
         ComboBox1.DisplayMember = Dt.Columns.Item(0).ToString
     End Sub
 
-    Private Sub LstUser_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles LstUser.DoubleClick
+    Private Sub LstCharges_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles LstCharges.DoubleClick
 
         dt3.Clear()
         dt3.Columns.Clear()
@@ -111,7 +111,7 @@ Public Class feditothercharges
         ' MultiSelect is off, so there is at most one selected item and the loop just takes it.
         ' Its Text is the ID, the first value passed to AddDataToLvw, though the id column is
         ' displayed last.
-        For Each Li In LstUser.SelectedItems
+        For Each Li In LstCharges.SelectedItems
 
             id = Li.Text
             Exit For
@@ -146,7 +146,7 @@ Public Class feditothercharges
     Private Sub btnChange_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnChange.Click
 
 
-        If LstUser.Items.Count > 0 And id <> "" Then
+        If LstCharges.Items.Count > 0 And id <> "" Then
 
             If txttype.Text <> "" Then
 
@@ -166,7 +166,7 @@ Public Class feditothercharges
                     MessageBox.Show("Completed")
                     ' fill in List
 
-                    LstUser.Items.Clear()
+                    LstCharges.Items.Clear()
                     ' Dt is also the combo's data source, so after this reuse for charges the
                     ' combo is reloaded below.
                     Dt.Clear()
@@ -181,7 +181,7 @@ Public Class feditothercharges
                     Da.Fill(Dt)
                     Com.Parameters.Clear()
                     For i = 0 To Dt.Rows.Count - 1
-                        AddDataToLvw(Me.LstUser, Dt.Rows.Item(i).Item(0).ToString, Dt.Rows.Item(i).Item(1).ToString, Dt.Rows.Item(i).Item(2).ToString)
+                        AddDataToLvw(Me.LstCharges, Dt.Rows.Item(i).Item(0).ToString, Dt.Rows.Item(i).Item(1).ToString, Dt.Rows.Item(i).Item(2).ToString)
                     Next
                     txttype.Text = ""
                     txtamount.Text = ""
@@ -218,7 +218,7 @@ Public Class feditothercharges
     End Sub
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
-        If LstUser.Items.Count > 0 And id <> "" Then
+        If LstCharges.Items.Count > 0 And id <> "" Then
             Dim result As MsgBoxResult
             result = MsgBox("Do you to delete this Record.", MsgBoxStyle.OkCancel + MsgBoxStyle.Information + MsgBoxStyle.DefaultButton1, "Hotel Management System")
             ' Cancel leaves the row in place.
@@ -235,7 +235,7 @@ Public Class feditothercharges
                 id = Nothing
                 MessageBox.Show("complete")
 
-                LstUser.Items.Clear()
+                LstCharges.Items.Clear()
                 Dt.Clear()
                 Dt.Columns.Clear()
 
@@ -249,7 +249,7 @@ Public Class feditothercharges
                 Da.Fill(Dt)
                 Com.Parameters.Clear()
                 For i = 0 To Dt.Rows.Count - 1
-                    AddDataToLvw(Me.LstUser, Dt.Rows.Item(i).Item(0).ToString, Dt.Rows.Item(i).Item(1).ToString, Dt.Rows.Item(i).Item(2).ToString)
+                    AddDataToLvw(Me.LstCharges, Dt.Rows.Item(i).Item(0).ToString, Dt.Rows.Item(i).Item(1).ToString, Dt.Rows.Item(i).Item(2).ToString)
                 Next
                 txttype.Text = ""
                 txtamount.Text = ""
@@ -273,14 +273,14 @@ Public Class feditothercharges
         End If
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Me.Close()
     End Sub
 
     Private Sub EditToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditToolStripMenuItem.Click
-        If LstUser.Items.Count > 0 And id <> "" Then
+        If LstCharges.Items.Count > 0 And id <> "" Then
 
-            For Each Li In LstUser.SelectedItems
+            For Each Li In LstCharges.SelectedItems
                 id = Li.Text
                 Exit For
             Next
@@ -341,9 +341,9 @@ Public Class feditothercharges
 
     Private Sub DeleteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteToolStripMenuItem.Click
 
-        If LstUser.Items.Count > 0 Then
+        If LstCharges.Items.Count > 0 Then
 
-            For Each Li In LstUser.SelectedItems
+            For Each Li In LstCharges.SelectedItems
                 id = Li.Text
                 Exit For
             Next
@@ -363,7 +363,7 @@ Public Class feditothercharges
                 Com.Parameters.Clear()
                 id = Nothing
 
-                LstUser.Items.Clear()
+                LstCharges.Items.Clear()
                 Dt.Clear()
                 Dt.Columns.Clear()
 
@@ -377,7 +377,7 @@ Public Class feditothercharges
                 Da.Fill(Dt)
                 Com.Parameters.Clear()
                 For i = 0 To Dt.Rows.Count - 1
-                    AddDataToLvw(Me.LstUser, Dt.Rows.Item(i).Item(0).ToString, Dt.Rows.Item(i).Item(1).ToString, Dt.Rows.Item(i).Item(2).ToString)
+                    AddDataToLvw(Me.LstCharges, Dt.Rows.Item(i).Item(0).ToString, Dt.Rows.Item(i).Item(1).ToString, Dt.Rows.Item(i).Item(2).ToString)
                 Next
                 txttype.Text = ""
                 txtamount.Text = ""
@@ -403,9 +403,9 @@ Public Class feditothercharges
 
     End Sub
 
-    Private Sub LstUser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LstUser.Click, LstUser.SelectedIndexChanged
+    Private Sub LstCharges_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LstCharges.Click, LstCharges.SelectedIndexChanged
 
-        For Each Li In LstUser.SelectedItems
+        For Each Li In LstCharges.SelectedItems
             id = Li.Text
             Exit For
         Next

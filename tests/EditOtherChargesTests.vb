@@ -21,18 +21,18 @@ Public Class EditOtherChargesTests
     Private Function Searched(ByVal cusid As String) As feditothercharges
         Dim form As feditothercharges = Opened()
         form.ComboBox1.SelectedValue = cusid
-        form.Button2.PerformClick()
+        form.btnSearch.PerformClick()
         Return form
     End Function
 
     ''' <summary>Selects the list's row with this type as a click does.</summary>
     Private Sub Pick(ByVal form As feditothercharges, ByVal type As String)
-        form.LstUser.Items.Cast(Of ListViewItem)().First(Function(item) item.SubItems(1).Text = type).Selected = True
-        Raise(form.LstUser, "OnClick", EventArgs.Empty)
+        form.LstCharges.Items.Cast(Of ListViewItem)().First(Function(item) item.SubItems(1).Text = type).Selected = True
+        Raise(form.LstCharges, "OnClick", EventArgs.Empty)
     End Sub
 
     Private Function Listed(ByVal form As feditothercharges) As String()
-        Return form.LstUser.Items.Cast(Of ListViewItem)().Select(Function(item) String.Join(" ", item.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text))).ToArray()
+        Return form.LstCharges.Items.Cast(Of ListViewItem)().Select(Function(item) String.Join(" ", item.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text))).ToArray()
     End Function
 
     Private Function Charges() As String()
@@ -44,12 +44,12 @@ Public Class EditOtherChargesTests
         Dim form As feditothercharges = Opened()
         Assert.Equal(New String() {"Cust-0015", "Cust-0016", "Cust-0017"}, form.ComboBox1.Items.Cast(Of DataRowView)().Select(Function(r) CStr(r(0))))
         form.ComboBox1.SelectedValue = "Cust-0015"
-        form.Button2.PerformClick()
+        form.btnSearch.PerformClick()
         Assert.Equal(New String() {"1 Laundry 20", "2 Minibar 35"}, Listed(form))
         Assert.Equal("Ann Lee", form.txtcustname.Text)
         Assert.Equal("P123", form.txtpassnumber.Text)
         form.ComboBox1.SelectedValue = "Cust-0017"
-        form.Button2.PerformClick()
+        form.btnSearch.PerformClick()
         Assert.Empty(Listed(form))
         form.Close()
     End Sub
@@ -58,7 +58,7 @@ Public Class EditOtherChargesTests
     Public Sub DoubleClickPutsTheChargesTypeAndAmountIntoTheBoxes()
         Dim form As feditothercharges = Searched("Cust-0015")
         Pick(form, "Minibar")
-        Raise(form.LstUser, "OnDoubleClick", EventArgs.Empty)
+        Raise(form.LstCharges, "OnDoubleClick", EventArgs.Empty)
         Assert.Equal("Minibar", form.txttype.Text)
         Assert.Equal("35", form.txtamount.Text)
         Assert.True(form.txttype.Enabled AndAlso form.txtamount.Enabled)
@@ -69,7 +69,7 @@ Public Class EditOtherChargesTests
     Public Sub ChangeWritesTheChargeAndReloadsTheListAndTheCombo()
         Dim form As feditothercharges = Searched("Cust-0015")
         Pick(form, "Laundry")
-        Raise(form.LstUser, "OnDoubleClick", EventArgs.Empty)
+        Raise(form.LstCharges, "OnDoubleClick", EventArgs.Empty)
         form.txttype.Text = "Dry clean"
         form.txtamount.Text = "25"
         Assert.Equal(New String() {"Completed"}, Answering(AddressOf form.btnChange.PerformClick))
@@ -86,12 +86,12 @@ Public Class EditOtherChargesTests
         Dim before As String() = Charges()
         Dim form As feditothercharges = Searched("Cust-0015")
         form.ComboBox1.SelectedValue = "Cust-0017"
-        form.Button2.PerformClick()
+        form.btnSearch.PerformClick()
         Assert.Equal(New String() {"Not Iteam Found for Update"}, Answering(AddressOf form.btnChange.PerformClick))
         form.ComboBox1.SelectedValue = "Cust-0015"
-        form.Button2.PerformClick()
+        form.btnSearch.PerformClick()
         Pick(form, "Laundry")
-        Raise(form.LstUser, "OnDoubleClick", EventArgs.Empty)
+        Raise(form.LstCharges, "OnDoubleClick", EventArgs.Empty)
         form.txttype.Text = ""
         Assert.Equal(New String() {"Please Enter Type of Charges"}, Answering(AddressOf form.btnChange.PerformClick))
         form.txttype.Text = "Dry clean"
@@ -99,7 +99,7 @@ Public Class EditOtherChargesTests
         Assert.Equal(New String() {"Please Enter amount"}, Answering(AddressOf form.btnChange.PerformClick))
         form.txtamount.Text = "25"
         form.ComboBox1.SelectedValue = "Cust-0016"
-        form.Button2.PerformClick()
+        form.btnSearch.PerformClick()
         Assert.Equal(New String() {"Not Iteam Found for Update"}, Answering(AddressOf form.btnChange.PerformClick))
         Assert.Equal(before, Charges())
         form.Close()
@@ -110,16 +110,16 @@ Public Class EditOtherChargesTests
         Dim form As feditothercharges = Searched("Cust-0015")
         Pick(form, "Laundry")
         form.ComboBox1.SelectedValue = "Cust-0016"
-        form.Button2.PerformClick()
+        form.btnSearch.PerformClick()
         Assert.Equal(New String() {"Not Iteam Found for Delete"}, Answering(AddressOf form.btnDelete.PerformClick))
         Assert.Equal(5, Charges().Length)
         form.ComboBox1.SelectedValue = "Cust-0017"
-        form.Button2.PerformClick()
+        form.btnSearch.PerformClick()
         Assert.Equal(New String() {"Not Iteam Found for Delete"}, Answering(AddressOf form.btnDelete.PerformClick))
         form.ComboBox1.SelectedValue = "Cust-0015"
-        form.Button2.PerformClick()
+        form.btnSearch.PerformClick()
         Pick(form, "Laundry")
-        form.LstUser.Items(1).Selected = True
+        form.LstCharges.Items(1).Selected = True
         Assert.Equal(New String() {Question}, Answering(AddressOf form.btnDelete.PerformClick, "Cancel"))
         Assert.Equal(5, Charges().Length)
         Assert.Equal(New String() {Question, "complete"}, Answering(AddressOf form.btnDelete.PerformClick, "OK"))
@@ -131,14 +131,14 @@ Public Class EditOtherChargesTests
     <Fact>
     Public Sub TheContextMenusDeleteAsksAndDeletesTheChargeOnOkOnly()
         Dim form As feditothercharges = Searched("Cust-0015")
-        form.LstUser.Items(1).Selected = True
+        form.LstCharges.Items(1).Selected = True
         Assert.Equal(New String() {Question}, Answering(AddressOf form.DeleteToolStripMenuItem.PerformClick, "Cancel"))
         Assert.Equal(2, Listed(form).Length)
         Assert.Equal(New String() {Question}, Answering(AddressOf form.DeleteToolStripMenuItem.PerformClick, "OK"))
         Assert.Equal(New String() {"1 Laundry 20"}, Listed(form))
         Assert.DoesNotContain("2 Minibar 35", Charges())
         Assert.Equal(New String() {"Not Iteam Found for Update"}, Answering(AddressOf form.EditToolStripMenuItem.PerformClick))
-        form.LstUser.Items.Clear()
+        form.LstCharges.Items.Clear()
         Assert.Equal(New String() {"Not Iteam Found for Delete"}, Answering(AddressOf form.DeleteToolStripMenuItem.PerformClick))
         form.Close()
     End Sub
@@ -148,7 +148,7 @@ Public Class EditOtherChargesTests
         Dim form As feditothercharges = Searched("Cust-0015")
         Assert.Equal(New String() {"Not Iteam Found for Update"}, Answering(AddressOf form.EditToolStripMenuItem.PerformClick))
         form.txtcustname.Text = ""
-        form.LstUser.Items(1).Selected = True
+        form.LstCharges.Items(1).Selected = True
         form.EditToolStripMenuItem.PerformClick()
         Assert.Equal(New String() {"Ann Lee", "P123", "Minibar", "35"}, {form.txtcustname.Text, form.txtpassnumber.Text, form.txttype.Text, form.txtamount.Text})
         Assert.True(form.txttype.Enabled AndAlso form.txtamount.Enabled AndAlso Not form.txtcustname.Enabled)
@@ -167,7 +167,7 @@ Public Class EditOtherChargesTests
             If e.Handled Then refused &= key
         Next
         Assert.Equal("a.-", refused)
-        form.Button1.PerformClick()
+        form.btnClose.PerformClick()
         Assert.True(form.IsDisposed)
     End Sub
 End Class
